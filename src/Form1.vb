@@ -14,9 +14,9 @@ Public Class Form1
         linkname = txtsitelink.Text
         titlename = txttitle.Text
 
-        ' Title "News" and link "feed.xml" produce title= " News " href= " feed.xml " inside the
+        ' Title "News" and link "feed.xml" produce title= "News" href= "feed.xml" inside the
         ' tag.
-        txtfinal.Text = "<link rel= ""alternate"" type= ""application/rss+xml""  title= "" " & titlename & " "" href= "" " & linkname & " "" >"
+        txtfinal.Text = "<link rel= ""alternate"" type= ""application/rss+xml""  title= """ & titlename & """ href= """ & linkname & """ >"
 
     End Sub
 End Class
